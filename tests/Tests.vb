@@ -7,6 +7,10 @@ Module Tests
     Function Main() As Integer
         Console.OutputEncoding = New Text.UTF8Encoding(False)
         Pruefe("Start: das Programm läuft nach einigen Sekunden noch", AddressOf StartDesProgramms)
+        Pruefe("Form1 Start Berechnung: Form2 mit Tabelle und Strecke", AddressOf StartBerechnung)
+        Pruefe("Form2 Start Grafik: fünf Reihen mit den Punkten der Strecke", AddressOf StartGrafik)
+        Pruefe("Form2 Neper: Form3 mit Winkel, Entfernung und Grafik", AddressOf BerechnungNachNeper)
+        Pruefe("Form1 Programm schließen: Form1 wird geschlossen", AddressOf ProgrammSchliessen)
         Console.WriteLine(bestanden & " passed, " & fehlgeschlagen & " failed")
         Return If(fehlgeschlagen = 0, 0, 1)
     End Function
@@ -34,5 +38,54 @@ Module Tests
             If Not beendet Then p.Kill()
             Erwarte(Not beendet, "das Programm endete sofort mit Code " & If(beendet, p.ExitCode, 0))
         End Using
+    End Sub
+
+    Private ReadOnly Property Formulare As testsphär2.My.MyProject.MyForms
+        Get
+            Return testsphär2.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Function Zahlen(inhalt As String) As Double()
+        Return Text.RegularExpressions.Regex.Matches(inhalt, "-?\d+(,\d+)?").Cast(Of Text.RegularExpressions.Match).Select(Function(m) CDbl(m.Value)).ToArray()
+    End Function
+
+    ' Die Vorgaben: A = (-46,5 / -23,5), B = (1 / 51,5).
+    Private Sub StartBerechnung()
+        Formulare.Form1.Show()
+        Formulare.Form1.Button1.PerformClick()
+        Dim f2 = Formulare.Form2
+        Erwarte(f2.Visible, "Form2 wird nicht gezeigt")
+        Erwarte(f2.ListBox1.Items.Count = 48, "Zeilen: " & f2.ListBox1.Items.Count)
+        Erwarte(Math.Abs(LL - 9970.28) < 0.05, "LL = " & LL)
+        Erwarte(f2.Label3.Text.Contains(Format(LL, "...,#.#")), "Label3: " & f2.Label3.Text)
+    End Sub
+
+    Private Sub StartGrafik()
+        Formulare.Form2.Button1.PerformClick()
+        Dim reihen = Formulare.Form2.Chart1.Series
+        Erwarte(String.Join("|", reihen.Select(Function(r) r.Name.Trim())) =
+            "PolarKoordinaten -x-|PolarKoordinaten -y-|PolarKoordinaten -z-|Gewählter Breitengrad bei B " & vbCrLf & "angegeben in PolarKoordinaten|Alpha-Kurs x 50",
+            "Reihen: " & reihen.Count)
+        Erwarte(String.Join(",", reihen.Select(Function(r) r.Points.Count)) = "49,49,49,4,48", "Punkte")
+        Erwarte(reihen(2).Points(0).XValue = -46.5 AndAlso Math.Abs(reihen(2).Points(0).YValues(0) - 6369 * Math.Sin(-23.5 * Math.PI / 180)) < 0.5,
+            "z bei A: " & reihen(2).Points(0).YValues(0))
+    End Sub
+
+    Private Sub BerechnungNachNeper()
+        Formulare.Form2.Button3.PerformClick()
+        Dim f3 = Formulare.Form3
+        Erwarte(f3.Visible, "Form3 wird nicht gezeigt")
+        f3.Button1.PerformClick()
+        Dim werte = Zahlen(f3.Label1.Text)
+        Erwarte(Math.Abs(werte(0) - 85.78) < 0.01 AndAlso Math.Abs(werte(1) - 9531) < 1, "Label1: " & f3.Label1.Text)
+        Erwarte(f3.Chart1.Series.Count = 5 AndAlso f3.Chart1.Series(2).Points.Count = 2, "Reihen: " & f3.Chart1.Series.Count)
+    End Sub
+
+    Private Sub ProgrammSchliessen()
+        Dim f1 = Formulare.Form1
+        f1.Show()
+        f1.Button2.PerformClick()
+        Erwarte(f1.IsDisposed, "Form1 ist noch offen")
     End Sub
 End Module
