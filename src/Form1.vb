@@ -39,6 +39,7 @@ Public Class Form1
 
         '     "       zunehmender Breitengrad von A an  "
         i = 0
+        zzA = zA
         ' z grows with latitude on the sphere, so comparing zB with zA picks whether latitude
         ' rises or falls from A.
         If zB > zA Then
@@ -70,7 +71,7 @@ Public Class Form1
     End Sub
 
     Private Sub Nordsued()
-        Do Until zzA < zB
+        Do Until zzA <= zB
 
             zz(i) = R * System.Math.Sin((BreiteA + i * PhiD) * a)
             RR = R * System.Math.Cos((BreiteA + i * PhiD) * a)
@@ -89,7 +90,7 @@ Public Class Form1
     End Sub
 
     Private Sub Weiter()
-        For i = 1 To Abs(LambdaDiff)
+        For i = 0 To Abs(LambdaDiff)
             laenge(i) = LaengeA + i * LambdaD
             breite(i) = BreiteA + i * PhiD
             zz(i) = R * System.Math.Sin((BreiteA + i * PhiD) * a)

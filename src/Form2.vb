@@ -20,7 +20,7 @@ Public Class Form2
         Label5.Text = "vom Position A nach B :    " _
             & Format(Alpha(1), "...,#.#  °") _
             & vbCrLf & " von A nach B vor Position B =    " _
-            & Format(Alpha(LambdaDiff), "...,#.#  ° ")
+            & Format(Alpha(Math.Abs(LambdaDiff)), "...,#.#  ° ")
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

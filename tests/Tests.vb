@@ -10,6 +10,7 @@ Module Tests
         Pruefe("Form1 Start Berechnung: Form2 mit Tabelle und Strecke", AddressOf StartBerechnung)
         Pruefe("Form2 Start Grafik: fünf Reihen mit den Punkten der Strecke", AddressOf StartGrafik)
         Pruefe("Form2 Neper: Form3 mit Winkel, Entfernung und Grafik", AddressOf BerechnungNachNeper)
+        Pruefe("Streckenformen: westlich, fallend, steigend, auf einem Breitenkreis", AddressOf Streckenformen)
         Pruefe("Form1 Programm schließen: Form1 wird geschlossen", AddressOf ProgrammSchliessen)
         Console.WriteLine(bestanden & " passed, " & fehlgeschlagen & " failed")
         Return If(fehlgeschlagen = 0, 0, 1)
@@ -80,6 +81,38 @@ Module Tests
         Dim werte = Zahlen(f3.Label1.Text)
         Erwarte(Math.Abs(werte(0) - 85.78) < 0.01 AndAlso Math.Abs(werte(1) - 9531) < 1, "Label1: " & f3.Label1.Text)
         Erwarte(f3.Chart1.Series.Count = 5 AndAlso f3.Chart1.Series(2).Points.Count = 2, "Reihen: " & f3.Chart1.Series.Count)
+    End Sub
+
+    ' Module1's values live as long as the process, and the program restarts between routes
+    ' (Application.Restart): each route here starts from the state a restart gives.
+    Private Sub NeueStrecke(laengeA As String, breiteA As String, laengeB As String, breiteB As String)
+        Formulare.Form2 = Nothing
+        LL = 0
+        zzA = 0
+        Array.Clear(xx, 0, xx.Length)
+        Array.Clear(yy, 0, yy.Length)
+        Array.Clear(zz, 0, zz.Length)
+        Dim f1 = Formulare.Form1
+        f1.Show()
+        f1.TextBox1.Text = laengeA
+        f1.TextBox2.Text = breiteA
+        f1.TextBox3.Text = laengeB
+        f1.TextBox4.Text = breiteB
+        f1.Button1.PerformClick()
+    End Sub
+
+    Private Sub Streckenformen()
+        NeueStrecke("10", "50", "-20", "40")
+        Erwarte(Formulare.Form2.ListBox1.Items.Count = 30 AndAlso laenge(30) = -20 AndAlso Formulare.Form2.Label5.Text.Contains("vor Position B"),
+            "B westlich von A: " & Formulare.Form2.Label5.Text)
+        NeueStrecke("10", "50", "40", "20")
+        Erwarte(Math.Abs(breite(30) - 20) < 2 AndAlso Math.Abs(LL - 4440) < 50, "fallende Breite: " & breite(30) & "°, " & LL & " km")
+        NeueStrecke("-10", "-50", "20", "-20")
+        Erwarte(Math.Abs(breite(30) + 20) < 2, "steigende Breite im Süden: " & breite(30) & "°")
+        NeueStrecke("10", "50", "40", "50")
+        Erwarte(breite(30) = 50 AndAlso Alpha(1) = 90 AndAlso Alpha(30) = 90 AndAlso Math.Abs(LL - 2140) < 10, "Breitenkreis 50°: " & Alpha(1) & "°, " & LL & " km")
+        NeueStrecke("10", "-30", "40", "-30")
+        Erwarte(Alpha(1) = 90 AndAlso Math.Abs(LL - 2890) < 10, "Breitenkreis -30°: " & Alpha(1) & "°, " & LL & " km")
     End Sub
 
     Private Sub ProgrammSchliessen()
