@@ -43,9 +43,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         g.DrawLines(New Pen(reihe.Color, reihe.BorderWidth), punkte)
                     ElseIf reihe.ChartType = SeriesChartType.Point Then
                         Dim d As Single = Math.Max(5, reihe.BorderWidth)
-                        For Each p In punkte
-                            g.FillEllipse(New SolidBrush(reihe.Color), p.X - d / 2, p.Y - d / 2, d, d)
-                        Next
+                        Using pinsel As New SolidBrush(reihe.Color)
+                            For Each p In punkte
+                                g.FillEllipse(pinsel, p.X - d / 2, p.Y - d / 2, d, d)
+                            Next
+                        End Using
                     End If
                 Next
                 g.ResetClip()
