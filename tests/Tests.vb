@@ -32,7 +32,10 @@ Module Tests
     End Sub
 
     ' Startet testsphr2.exe als eigenen Prozess, wie die README es tut.
+    ' Zuvor öffnet der Testprozess selbst seine Verbindung zum X-Server: endet der letzte Client,
+    ' setzt sich Xvfb zurück und weist neue Verbindungen eine Weile ab.
     Private Sub StartDesProgramms()
+        Erwarte(Windows.Forms.Screen.PrimaryScreen IsNot Nothing, "kein Bildschirm")
         Dim exe = GetType(testsphär2.Form1).Assembly.Location
         Using p = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
             Dim beendet = p.WaitForExit(4000)
