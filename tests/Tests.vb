@@ -6,6 +6,9 @@ Module Tests
     <STAThread>
     Function Main() As Integer
         Console.OutputEncoding = New Text.UTF8Encoding(False)
+        ' Der Testprozess öffnet seine Verbindung zum X-Server vor allen Tests: endet der letzte Client,
+        ' setzt sich Xvfb zurück und weist neue Verbindungen eine Weile ab.
+        Dim bildschirm = Windows.Forms.Screen.PrimaryScreen
         Pruefe("Start: das Programm läuft nach einigen Sekunden noch", AddressOf StartDesProgramms)
         Pruefe("Form1 Start Berechnung: Form2 mit Tabelle und Strecke", AddressOf StartBerechnung)
         Pruefe("Form2 Start Grafik: fünf Reihen mit den Punkten der Strecke", AddressOf StartGrafik)
@@ -32,10 +35,7 @@ Module Tests
     End Sub
 
     ' Startet testsphr2.exe als eigenen Prozess, wie die README es tut.
-    ' Zuvor öffnet der Testprozess selbst seine Verbindung zum X-Server: endet der letzte Client,
-    ' setzt sich Xvfb zurück und weist neue Verbindungen eine Weile ab.
     Private Sub StartDesProgramms()
-        Erwarte(Windows.Forms.Screen.PrimaryScreen IsNot Nothing, "kein Bildschirm")
         Dim exe = GetType(testsphär2.Form1).Assembly.Location
         Using p = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
             Dim beendet = p.WaitForExit(4000)
