@@ -20,8 +20,8 @@ Public Class Form1
         xA = R * System.Math.Cos(LaengeA * a) * System.Math.Cos(BreiteA * a)
         yA = R * System.Math.Sin(LaengeA * a) * System.Math.Cos(BreiteA * a)
         zA = R * System.Math.Sin(BreiteA * a)
-        xB = R * System.Math.Cos(LaengeB * a) * System.Math.Cos(BreiteA * a)
-        yB = R * System.Math.Sin(LaengeB * a) * System.Math.Cos(BreiteA * a)
+        xB = R * System.Math.Cos(LaengeB * a) * System.Math.Cos(BreiteB * a)
+        yB = R * System.Math.Sin(LaengeB * a) * System.Math.Cos(BreiteB * a)
         zB = R * System.Math.Sin(BreiteB * a)
 
         '        "                  Gleichlageninterpolation "
@@ -98,6 +98,7 @@ Public Class Form1
             xx(i) = RR * System.Math.Cos((LaengeA + i * LambdaD) * a)
             yy(i) = RR * System.Math.Sin((LaengeA + i * LambdaD) * a)
         Next i
+        LL = 0
         For i = 1 To Abs(LambdaDiff)
             zr1 = xx(i) - xx(i - 1)
             zr2 = yy(i) - yy(i - 1)
@@ -111,6 +112,7 @@ Public Class Form1
             ' LL sums the chords, giving the route length in the units of R.
             LL = LL + zr5
         Next
+        Form2.ListBox1.Items.Clear()
         For i = 1 To Abs(LambdaDiff)
             Form2.ListBox1.Items.Add(i & "                       " & Format(Alpha(i), "   ,###.# °") & "                       " & Format(laenge(i), "   ###.#°") & "                    " & Format(breite(i), "   ,###.#°"))
         Next

@@ -22,14 +22,19 @@ Public Class Form3
         zr2 = ((1 - ((Math.Cos((LaengeA - LaengeB) * a)) * Math.Cos(BreiteA * a) * Math.Cos(BreiteB * a) + (Math.Sin(BreiteA * a) * Math.Sin(BreiteB * a))) ^ 2) ^ 0.5)
         zr3 = Math.Cos(BreiteB * a) * Math.Sin(BreiteA * a) - Math.Cos((LaengeA - LaengeB) * a) * Math.Cos(BreiteA * a) * Math.Sin(BreiteB * a)
         zr4 = ((1 - ((Math.Cos((LaengeA - LaengeB) * a)) * Math.Cos(BreiteA * a) * Math.Cos(BreiteB * a) + (Math.Sin(BreiteA * a) * Math.Sin(BreiteB * a))) ^ 2) ^ 0.5)
-        ' Acos keeps alpha1 and beta1 within 0 to 180 degrees.
+        ' Acos gives 0 to 180 degrees, the courses for B east of A; for B west of A they are
+        ' mirrored to 180 to 360 degrees.
         alpha1 = Math.Acos(zr1 / zr2) / a
         ' bei A
         beta1 = Math.Acos(zr3 / zr4) / a
         ' bei B
+        If (LaengeB - LaengeA + 360) Mod 360 > 180 Then
+            alpha1 = 360 - alpha1
+            beta1 = 360 - beta1
+        End If
 
         Label2.Text = "kurs alpha =" & alpha1 & vbCrLf & " kurs beta =" & beta1
-        Label3.Text = "rechtweis. Kurs bei A) nach B) = " & alpha1 & vbCrLf & "rechtweis. Kurs bei B) nach B) =" & (180 - beta1) & vbCrLf & "rechtweis. Kurz bei B) nach A = " & (360 - beta1) & vbCrLf & "rechtweis. Kurs bei A) nach A) =" & (180 + alpha1)
+        Label3.Text = "rechtweis. Kurs bei A) nach B) = " & alpha1 & vbCrLf & "rechtweis. Kurs bei B) nach B) =" & ((540 - beta1) Mod 360) & vbCrLf & "rechtweis. Kurz bei B) nach A = " & (360 - beta1) & vbCrLf & "rechtweis. Kurs bei A) nach A) =" & ((180 + alpha1) Mod 360)
     End Sub
     Private Sub Sphaer4()
         ' Clearing drops the designer's Series1 so that indices 0 to 4 below match the order of

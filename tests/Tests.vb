@@ -84,6 +84,11 @@ Module Tests
         Dim werte = Zahlen(f3.Label1.Text)
         Erwarte(Math.Abs(werte(0) - 85.78) < 0.01 AndAlso Math.Abs(werte(1) - 9531) < 1, "Label1: " & f3.Label1.Text)
         Erwarte(f3.Chart1.Series.Count = 5 AndAlso f3.Chart1.Series(2).Points.Count = 2, "Reihen: " & f3.Chart1.Series.Count)
+        ' B westlich von A: der Kurs bei A liegt zwischen 180° und 360°, die Kurslinie zeigt nach Westen.
+        LaengeA = 1 : BreiteA = 51.5 : LaengeB = -46.5 : BreiteB = -23.5
+        f3.Button1.PerformClick()
+        Dim kurs = Zahlen(f3.Label3.Text)
+        Erwarte(kurs(0) > 180 AndAlso kurs.All(Function(k) k >= 0 AndAlso k < 360) AndAlso f3.Chart1.Series(3).Points(1).XValue < 1, "Label3: " & f3.Label3.Text)
     End Sub
 
     ' Module1's values live as long as the process, and the program restarts between routes
