@@ -95,7 +95,6 @@ Module Tests
     ' (Application.Restart): each route here starts from the state a restart gives.
     Private Sub NeueStrecke(laengeA As String, breiteA As String, laengeB As String, breiteB As String)
         Formulare.Form2 = Nothing
-        LL = 0
         zzA = 0
         Array.Clear(xx, 0, xx.Length)
         Array.Clear(yy, 0, yy.Length)
