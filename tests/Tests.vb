@@ -91,14 +91,10 @@ Module Tests
         Erwarte(kurs(0) > 180 AndAlso kurs.All(Function(k) k >= 0 AndAlso k < 360) AndAlso f3.Chart1.Series(3).Points(1).XValue < 1, "Label3: " & f3.Label3.Text)
     End Sub
 
-    ' Module1's values live as long as the process, and the program restarts between routes
-    ' (Application.Restart): each route here starts from the state a restart gives.
+    ' The program restarts between routes (Application.Restart): each route here gets a new Form2,
+    ' whose Load writes the labels again; Sphaer1 and Weiter set Module1's values again themselves.
     Private Sub NeueStrecke(laengeA As String, breiteA As String, laengeB As String, breiteB As String)
         Formulare.Form2 = Nothing
-        zzA = 0
-        Array.Clear(xx, 0, xx.Length)
-        Array.Clear(yy, 0, yy.Length)
-        Array.Clear(zz, 0, zz.Length)
         Dim f1 = Formulare.Form1
         f1.Show()
         f1.TextBox1.Text = laengeA
